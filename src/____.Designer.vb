@@ -1,0 +1,2607 @@
+Partial Class 投げ上げ
+    Inherits System.Windows.Forms.Form
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.m3 = New System.Windows.Forms.TextBox()
+        Me.m2 = New System.Windows.Forms.TextBox()
+        Me.m1 = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.d2 = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.d1 = New System.Windows.Forms.TextBox()
+        Me.d3 = New System.Windows.Forms.TextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.th1 = New System.Windows.Forms.TextBox()
+        Me.v1 = New System.Windows.Forms.TextBox()
+        Me.y1 = New System.Windows.Forms.TextBox()
+        Me.t1 = New System.Windows.Forms.TextBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.th2 = New System.Windows.Forms.TextBox()
+        Me.v2 = New System.Windows.Forms.TextBox()
+        Me.y2 = New System.Windows.Forms.TextBox()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.t2 = New System.Windows.Forms.TextBox()
+        Me.th3 = New System.Windows.Forms.TextBox()
+        Me.v3 = New System.Windows.Forms.TextBox()
+        Me.y3 = New System.Windows.Forms.TextBox()
+        Me.t3 = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.v01 = New System.Windows.Forms.TextBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.v02 = New System.Windows.Forms.TextBox()
+        Me.v03 = New System.Windows.Forms.TextBox()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.h1 = New System.Windows.Forms.TextBox()
+        Me.h2 = New System.Windows.Forms.TextBox()
+        Me.h3 = New System.Windows.Forms.TextBox()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.reset1 = New System.Windows.Forms.Button()
+        Me.reset2 = New System.Windows.Forms.Button()
+        Me.keisan1 = New System.Windows.Forms.Button()
+        Me.keisan2 = New System.Windows.Forms.Button()
+        Me.keisan3 = New System.Windows.Forms.Button()
+        Me.reset3 = New System.Windows.Forms.Button()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.tL1 = New System.Windows.Forms.TextBox()
+        Me.tL2 = New System.Windows.Forms.TextBox()
+        Me.vL1 = New System.Windows.Forms.TextBox()
+        Me.vL2 = New System.Windows.Forms.TextBox()
+        Me.tL3 = New System.Windows.Forms.TextBox()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.vL3 = New System.Windows.Forms.TextBox()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.water = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.end1 = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.k11Radio = New System.Windows.Forms.RadioButton()
+        Me.k3Radio = New System.Windows.Forms.RadioButton()
+        Me.k2Radio = New System.Windows.Forms.RadioButton()
+        Me.k1Radio = New System.Windows.Forms.RadioButton()
+        Me.k0Radio = New System.Windows.Forms.RadioButton()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.kyuutairei = New System.Windows.Forms.Label()
+        Me.kyuutai = New System.Windows.Forms.Label()
+        Me.投げ下ろしへ = New System.Windows.Forms.Button()
+        Me.vtfig = New System.Windows.Forms.Label()
+        Me.ytfig = New System.Windows.Forms.Label()
+        Me.table1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.dd11 = New System.Windows.Forms.Label()
+        Me.dname11 = New System.Windows.Forms.Label()
+        Me.R1 = New System.Windows.Forms.Label()
+        Me.L1 = New System.Windows.Forms.Label()
+        Me.dm1 = New System.Windows.Forms.Label()
+        Me.dd1 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.dname1 = New System.Windows.Forms.Label()
+        Me.dname3 = New System.Windows.Forms.Label()
+        Me.dname4 = New System.Windows.Forms.Label()
+        Me.dname5 = New System.Windows.Forms.Label()
+        Me.dname6 = New System.Windows.Forms.Label()
+        Me.dname7 = New System.Windows.Forms.Label()
+        Me.dd2 = New System.Windows.Forms.Label()
+        Me.dd3 = New System.Windows.Forms.Label()
+        Me.dd4 = New System.Windows.Forms.Label()
+        Me.dd5 = New System.Windows.Forms.Label()
+        Me.dd6 = New System.Windows.Forms.Label()
+        Me.dd7 = New System.Windows.Forms.Label()
+        Me.dd8 = New System.Windows.Forms.Label()
+        Me.dm2 = New System.Windows.Forms.Label()
+        Me.dm3 = New System.Windows.Forms.Label()
+        Me.dname9 = New System.Windows.Forms.Label()
+        Me.dm5 = New System.Windows.Forms.Label()
+        Me.dm4 = New System.Windows.Forms.Label()
+        Me.dm6 = New System.Windows.Forms.Label()
+        Me.dm7 = New System.Windows.Forms.Label()
+        Me.dm8 = New System.Windows.Forms.Label()
+        Me.L2 = New System.Windows.Forms.Label()
+        Me.L3 = New System.Windows.Forms.Label()
+        Me.L5 = New System.Windows.Forms.Label()
+        Me.L6 = New System.Windows.Forms.Label()
+        Me.L7 = New System.Windows.Forms.Label()
+        Me.R2 = New System.Windows.Forms.Label()
+        Me.R3 = New System.Windows.Forms.Label()
+        Me.R4 = New System.Windows.Forms.Label()
+        Me.R5 = New System.Windows.Forms.Label()
+        Me.R6 = New System.Windows.Forms.Label()
+        Me.R7 = New System.Windows.Forms.Label()
+        Me.R8 = New System.Windows.Forms.Label()
+        Me.L4 = New System.Windows.Forms.Label()
+        Me.L8 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.dname8 = New System.Windows.Forms.Label()
+        Me.dname10 = New System.Windows.Forms.Label()
+        Me.dm10 = New System.Windows.Forms.Label()
+        Me.R10 = New System.Windows.Forms.Label()
+        Me.L9 = New System.Windows.Forms.Label()
+        Me.R9 = New System.Windows.Forms.Label()
+        Me.dm9 = New System.Windows.Forms.Label()
+        Me.dd9 = New System.Windows.Forms.Label()
+        Me.L10 = New System.Windows.Forms.Label()
+        Me.dname2 = New System.Windows.Forms.Label()
+        Me.dd10 = New System.Windows.Forms.Label()
+        Me.L11 = New System.Windows.Forms.Label()
+        Me.dm11 = New System.Windows.Forms.Label()
+        Me.R11 = New System.Windows.Forms.Label()
+        Me.gHlabel = New System.Windows.Forms.Label()
+        Me.gH = New System.Windows.Forms.GroupBox()
+        Me.closegH = New System.Windows.Forms.Button()
+        Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
+        Me.vtxt = New System.Windows.Forms.TextBox()
+        Me.ttxt = New System.Windows.Forms.TextBox()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.htxt = New System.Windows.Forms.TextBox()
+        Me.fallcalc = New System.Windows.Forms.Button()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Digit = New System.Windows.Forms.NumericUpDown()
+        Me.picvt = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Lname1 = New System.Windows.Forms.TextBox()
+        Me.Rname1 = New System.Windows.Forms.TextBox()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.TableLayoutPanel2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.table1.SuspendLayout()
+        Me.gH.SuspendLayout()
+        Me.TableLayoutPanel3.SuspendLayout()
+        CType(Me.Digit, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picvt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.Aqua
+        Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label1.Location = New System.Drawing.Point(551, 12)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(626, 48)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "球体の投げ上げ（上昇距離と上昇速度）" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.OutsetDouble
+        Me.TableLayoutPanel1.ColumnCount = 7
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 22.52713!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 17.87835!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 7.94594!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 17.87835!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 7.94594!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 17.87835!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 7.94594!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Label29, 4, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label18, 6, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label17, 4, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.m3, 5, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.m2, 3, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.m1, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label15, 6, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label14, 4, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.d2, 3, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label7, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label8, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.d1, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.d3, 5, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label16, 2, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label9, 0, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label10, 0, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label11, 0, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label6, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.th1, 1, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.v1, 1, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.y1, 1, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.t1, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label25, 2, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label22, 2, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label19, 2, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label37, 2, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.th2, 3, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.v2, 3, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.y2, 3, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label23, 4, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label20, 4, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.t2, 3, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.th3, 5, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.v3, 5, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.y3, 5, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.t3, 5, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label27, 6, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label24, 6, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label21, 6, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.v01, 1, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label38, 6, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label39, 4, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.v02, 3, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.v03, 5, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label40, 0, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.h1, 1, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.h2, 3, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.h3, 5, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label41, 2, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label42, 4, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label43, 6, 7)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label28, 2, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label26, 4, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label30, 6, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label13, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.reset1, 1, 11)
+        Me.TableLayoutPanel1.Controls.Add(Me.reset2, 3, 11)
+        Me.TableLayoutPanel1.Controls.Add(Me.keisan1, 1, 10)
+        Me.TableLayoutPanel1.Controls.Add(Me.keisan2, 3, 10)
+        Me.TableLayoutPanel1.Controls.Add(Me.keisan3, 5, 10)
+        Me.TableLayoutPanel1.Controls.Add(Me.reset3, 5, 11)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label12, 0, 6)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label36, 0, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label44, 0, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.tL1, 1, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.tL2, 3, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.vL1, 1, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.vL2, 3, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.tL3, 5, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label45, 2, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label46, 4, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label47, 6, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.vL3, 5, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label48, 2, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label49, 4, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label50, 6, 9)
+        Me.TableLayoutPanel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(62, 160)
+        Me.TableLayoutPanel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 12
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.299999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.999999!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(858, 590)
+        Me.TableLayoutPanel1.TabIndex = 2
+        '
+        'Label29
+        '
+        Me.Label29.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label29.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label29.ForeColor = System.Drawing.Color.Black
+        Me.Label29.Location = New System.Drawing.Point(566, 252)
+        Me.Label29.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(52, 30)
+        Me.Label29.TabIndex = 43
+        Me.Label29.Text = "m/s"
+        Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label18
+        '
+        Me.Label18.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label18.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label18.ForeColor = System.Drawing.Color.Black
+        Me.Label18.Location = New System.Drawing.Point(787, 60)
+        Me.Label18.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(52, 30)
+        Me.Label18.TabIndex = 32
+        Me.Label18.Text = "mg"
+        Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label17
+        '
+        Me.Label17.BackColor = System.Drawing.SystemColors.Window
+        Me.Label17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label17.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label17.ForeColor = System.Drawing.Color.Black
+        Me.Label17.Location = New System.Drawing.Point(566, 60)
+        Me.Label17.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(52, 30)
+        Me.Label17.TabIndex = 31
+        Me.Label17.Text = "g"
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'm3
+        '
+        Me.m3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.m3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.m3.Location = New System.Drawing.Point(644, 59)
+        Me.m3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.m3.Name = "m3"
+        Me.m3.Size = New System.Drawing.Size(134, 36)
+        Me.m3.TabIndex = 20
+        Me.m3.Text = "?"
+        Me.m3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'm2
+        '
+        Me.m2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.m2.Location = New System.Drawing.Point(423, 59)
+        Me.m2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.m2.Name = "m2"
+        Me.m2.Size = New System.Drawing.Size(134, 36)
+        Me.m2.TabIndex = 18
+        Me.m2.Text = "5.5"
+        Me.m2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'm1
+        '
+        Me.m1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.m1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.m1.Location = New System.Drawing.Point(202, 59)
+        Me.m1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.m1.Name = "m1"
+        Me.m1.Size = New System.Drawing.Size(134, 36)
+        Me.m1.TabIndex = 16
+        Me.m1.Text = "2.7"
+        Me.m1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label15
+        '
+        Me.Label15.BackColor = System.Drawing.SystemColors.Window
+        Me.Label15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label15.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label15.ForeColor = System.Drawing.Color.Black
+        Me.Label15.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label15.Location = New System.Drawing.Point(787, 12)
+        Me.Label15.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(52, 30)
+        Me.Label15.TabIndex = 15
+        Me.Label15.Text = "㎜"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label14
+        '
+        Me.Label14.BackColor = System.Drawing.SystemColors.Window
+        Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label14.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label14.ForeColor = System.Drawing.Color.Black
+        Me.Label14.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label14.Location = New System.Drawing.Point(566, 12)
+        Me.Label14.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(60, 30)
+        Me.Label14.TabIndex = 14
+        Me.Label14.Text = "cm"
+        Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'd2
+        '
+        Me.d2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.d2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.d2.Location = New System.Drawing.Point(423, 11)
+        Me.d2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.d2.Name = "d2"
+        Me.d2.Size = New System.Drawing.Size(134, 36)
+        Me.d2.TabIndex = 12
+        Me.d2.Text = "1.1"
+        Me.d2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label7
+        '
+        Me.Label7.BackColor = System.Drawing.SystemColors.HighlightText
+        Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label7.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label7.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label7.Location = New System.Drawing.Point(7, 3)
+        Me.Label7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(176, 44)
+        Me.Label7.TabIndex = 1
+        Me.Label7.Text = "直径 d=2r"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.SystemColors.Window
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label8.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label8.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label8.Location = New System.Drawing.Point(7, 51)
+        Me.Label8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(176, 44)
+        Me.Label8.TabIndex = 2
+        Me.Label8.Text = "質量 m"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'd1
+        '
+        Me.d1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.d1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.d1.Location = New System.Drawing.Point(202, 11)
+        Me.d1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.d1.Name = "d1"
+        Me.d1.Size = New System.Drawing.Size(134, 36)
+        Me.d1.TabIndex = 10
+        Me.d1.Text = "4.0"
+        Me.d1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'd3
+        '
+        Me.d3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.d3.Location = New System.Drawing.Point(644, 11)
+        Me.d3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.d3.Name = "d3"
+        Me.d3.Size = New System.Drawing.Size(134, 36)
+        Me.d3.TabIndex = 13
+        Me.d3.Text = "2.0"
+        Me.d3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.SystemColors.Window
+        Me.Label16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label16.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label16.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.Black
+        Me.Label16.Location = New System.Drawing.Point(345, 60)
+        Me.Label16.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(52, 30)
+        Me.Label16.TabIndex = 30
+        Me.Label16.Text = "g"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label9
+        '
+        Me.Label9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label9.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label9.Font = New System.Drawing.Font("MS UI Gothic", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label9.Location = New System.Drawing.Point(7, 243)
+        Me.Label9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(176, 44)
+        Me.Label9.TabIndex = 3
+        Me.Label9.Text = "上昇速度 v"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label10
+        '
+        Me.Label10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label10.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label10.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label10.Location = New System.Drawing.Point(7, 195)
+        Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(176, 44)
+        Me.Label10.TabIndex = 4
+        Me.Label10.Text = "上昇距離 y"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.SystemColors.Window
+        Me.Label11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label11.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label11.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label11.Location = New System.Drawing.Point(7, 147)
+        Me.Label11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(176, 44)
+        Me.Label11.TabIndex = 5
+        Me.Label11.Text = "上昇時間 t "
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.SystemColors.Window
+        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label6.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label6.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label6.Location = New System.Drawing.Point(7, 99)
+        Me.Label6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(176, 44)
+        Me.Label6.TabIndex = 48
+        Me.Label6.Text = "初速度 V0"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'th1
+        '
+        Me.th1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.th1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.th1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.th1.Location = New System.Drawing.Point(202, 299)
+        Me.th1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.th1.Name = "th1"
+        Me.th1.Size = New System.Drawing.Size(134, 36)
+        Me.th1.TabIndex = 29
+        Me.th1.Text = "?"
+        Me.th1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'v1
+        '
+        Me.v1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.v1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.v1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v1.Location = New System.Drawing.Point(202, 251)
+        Me.v1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v1.Name = "v1"
+        Me.v1.Size = New System.Drawing.Size(134, 36)
+        Me.v1.TabIndex = 23
+        Me.v1.Text = "?"
+        Me.v1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'y1
+        '
+        Me.y1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.y1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.y1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.y1.Location = New System.Drawing.Point(202, 203)
+        Me.y1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.y1.Name = "y1"
+        Me.y1.Size = New System.Drawing.Size(134, 36)
+        Me.y1.TabIndex = 28
+        Me.y1.Text = "?"
+        Me.y1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        't1
+        '
+        Me.t1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.t1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.t1.Location = New System.Drawing.Point(202, 155)
+        Me.t1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.t1.Name = "t1"
+        Me.t1.Size = New System.Drawing.Size(134, 36)
+        Me.t1.TabIndex = 22
+        Me.t1.Text = "0.5"
+        Me.t1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label25
+        '
+        Me.Label25.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label25.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label25.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label25.ForeColor = System.Drawing.Color.Black
+        Me.Label25.Location = New System.Drawing.Point(345, 252)
+        Me.Label25.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(52, 30)
+        Me.Label25.TabIndex = 39
+        Me.Label25.Text = "m/s"
+        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label22
+        '
+        Me.Label22.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label22.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label22.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label22.ForeColor = System.Drawing.Color.Black
+        Me.Label22.Location = New System.Drawing.Point(345, 204)
+        Me.Label22.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(52, 30)
+        Me.Label22.TabIndex = 36
+        Me.Label22.Text = "m"
+        Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label19
+        '
+        Me.Label19.BackColor = System.Drawing.SystemColors.Window
+        Me.Label19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label19.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label19.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label19.ForeColor = System.Drawing.Color.Black
+        Me.Label19.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label19.Location = New System.Drawing.Point(345, 156)
+        Me.Label19.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(52, 30)
+        Me.Label19.TabIndex = 33
+        Me.Label19.Text = "ｓ"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label37
+        '
+        Me.Label37.BackColor = System.Drawing.Color.White
+        Me.Label37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label37.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label37.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label37.ForeColor = System.Drawing.Color.Black
+        Me.Label37.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label37.Location = New System.Drawing.Point(345, 108)
+        Me.Label37.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(52, 30)
+        Me.Label37.TabIndex = 49
+        Me.Label37.Text = "m/s"
+        Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'th2
+        '
+        Me.th2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.th2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.th2.Location = New System.Drawing.Point(423, 299)
+        Me.th2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.th2.Name = "th2"
+        Me.th2.Size = New System.Drawing.Size(134, 36)
+        Me.th2.TabIndex = 17
+        Me.th2.Text = "?"
+        Me.th2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.th2.UseWaitCursor = True
+        '
+        'v2
+        '
+        Me.v2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.v2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v2.Location = New System.Drawing.Point(423, 251)
+        Me.v2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v2.Name = "v2"
+        Me.v2.Size = New System.Drawing.Size(134, 36)
+        Me.v2.TabIndex = 25
+        Me.v2.Text = "?"
+        Me.v2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.v2.UseWaitCursor = True
+        '
+        'y2
+        '
+        Me.y2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.y2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.y2.Location = New System.Drawing.Point(423, 203)
+        Me.y2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.y2.Name = "y2"
+        Me.y2.Size = New System.Drawing.Size(134, 36)
+        Me.y2.TabIndex = 11
+        Me.y2.Text = "?"
+        Me.y2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label23
+        '
+        Me.Label23.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label23.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label23.ForeColor = System.Drawing.Color.Black
+        Me.Label23.Location = New System.Drawing.Point(566, 204)
+        Me.Label23.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(52, 30)
+        Me.Label23.TabIndex = 37
+        Me.Label23.Text = "m"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label20
+        '
+        Me.Label20.BackColor = System.Drawing.SystemColors.Window
+        Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label20.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label20.ForeColor = System.Drawing.Color.Black
+        Me.Label20.Location = New System.Drawing.Point(566, 156)
+        Me.Label20.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(52, 30)
+        Me.Label20.TabIndex = 34
+        Me.Label20.Text = "ｓ"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        't2
+        '
+        Me.t2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.t2.Location = New System.Drawing.Point(423, 155)
+        Me.t2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.t2.Name = "t2"
+        Me.t2.Size = New System.Drawing.Size(134, 36)
+        Me.t2.TabIndex = 24
+        Me.t2.Text = "0.5"
+        Me.t2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'th3
+        '
+        Me.th3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.th3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.th3.Location = New System.Drawing.Point(644, 299)
+        Me.th3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.th3.Name = "th3"
+        Me.th3.Size = New System.Drawing.Size(134, 36)
+        Me.th3.TabIndex = 19
+        Me.th3.Text = "?"
+        Me.th3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'v3
+        '
+        Me.v3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.v3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v3.Location = New System.Drawing.Point(644, 251)
+        Me.v3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v3.Name = "v3"
+        Me.v3.Size = New System.Drawing.Size(134, 36)
+        Me.v3.TabIndex = 21
+        Me.v3.Text = "?"
+        Me.v3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'y3
+        '
+        Me.y3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.y3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.y3.Location = New System.Drawing.Point(644, 203)
+        Me.y3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.y3.Name = "y3"
+        Me.y3.Size = New System.Drawing.Size(134, 36)
+        Me.y3.TabIndex = 27
+        Me.y3.Text = "?"
+        Me.y3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        't3
+        '
+        Me.t3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.t3.Location = New System.Drawing.Point(644, 155)
+        Me.t3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.t3.Name = "t3"
+        Me.t3.Size = New System.Drawing.Size(134, 36)
+        Me.t3.TabIndex = 26
+        Me.t3.Text = "0.5"
+        Me.t3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label27
+        '
+        Me.Label27.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label27.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label27.ForeColor = System.Drawing.Color.Black
+        Me.Label27.Location = New System.Drawing.Point(787, 252)
+        Me.Label27.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(52, 30)
+        Me.Label27.TabIndex = 41
+        Me.Label27.Text = "m/s"
+        Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label24
+        '
+        Me.Label24.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label24.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label24.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label24.ForeColor = System.Drawing.Color.Black
+        Me.Label24.Location = New System.Drawing.Point(787, 204)
+        Me.Label24.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(52, 30)
+        Me.Label24.TabIndex = 38
+        Me.Label24.Text = "m"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label21
+        '
+        Me.Label21.BackColor = System.Drawing.SystemColors.Window
+        Me.Label21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label21.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label21.ForeColor = System.Drawing.Color.Black
+        Me.Label21.Location = New System.Drawing.Point(787, 156)
+        Me.Label21.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(52, 30)
+        Me.Label21.TabIndex = 35
+        Me.Label21.Text = "ｓ"
+        Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'v01
+        '
+        Me.v01.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.v01.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v01.Location = New System.Drawing.Point(202, 107)
+        Me.v01.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v01.Name = "v01"
+        Me.v01.Size = New System.Drawing.Size(134, 36)
+        Me.v01.TabIndex = 50
+        Me.v01.Text = "10"
+        Me.v01.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label38
+        '
+        Me.Label38.BackColor = System.Drawing.Color.White
+        Me.Label38.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label38.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label38.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label38.ForeColor = System.Drawing.Color.Black
+        Me.Label38.Location = New System.Drawing.Point(787, 108)
+        Me.Label38.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(52, 30)
+        Me.Label38.TabIndex = 51
+        Me.Label38.Text = "m/s"
+        Me.Label38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label39
+        '
+        Me.Label39.BackColor = System.Drawing.Color.White
+        Me.Label39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label39.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label39.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label39.ForeColor = System.Drawing.Color.Black
+        Me.Label39.Location = New System.Drawing.Point(566, 108)
+        Me.Label39.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(52, 30)
+        Me.Label39.TabIndex = 52
+        Me.Label39.Text = "m/s"
+        Me.Label39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'v02
+        '
+        Me.v02.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.v02.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v02.Location = New System.Drawing.Point(423, 107)
+        Me.v02.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v02.Name = "v02"
+        Me.v02.Size = New System.Drawing.Size(134, 36)
+        Me.v02.TabIndex = 53
+        Me.v02.Text = "10"
+        Me.v02.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'v03
+        '
+        Me.v03.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.v03.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.v03.Location = New System.Drawing.Point(644, 107)
+        Me.v03.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.v03.Name = "v03"
+        Me.v03.Size = New System.Drawing.Size(134, 36)
+        Me.v03.TabIndex = 54
+        Me.v03.Text = "10"
+        Me.v03.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label40
+        '
+        Me.Label40.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label40.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label40.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label40.Font = New System.Drawing.Font("MS UI Gothic", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label40.Location = New System.Drawing.Point(3, 339)
+        Me.Label40.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(184, 44)
+        Me.Label40.TabIndex = 55
+        Me.Label40.Text = "最高点高さ h"
+        Me.Label40.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'h1
+        '
+        Me.h1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.h1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.h1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.h1.Location = New System.Drawing.Point(202, 347)
+        Me.h1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.h1.Name = "h1"
+        Me.h1.Size = New System.Drawing.Size(134, 36)
+        Me.h1.TabIndex = 56
+        Me.h1.Text = "?"
+        Me.h1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'h2
+        '
+        Me.h2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.h2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.h2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.h2.Location = New System.Drawing.Point(423, 347)
+        Me.h2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.h2.Name = "h2"
+        Me.h2.Size = New System.Drawing.Size(134, 36)
+        Me.h2.TabIndex = 57
+        Me.h2.Text = "?"
+        Me.h2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'h3
+        '
+        Me.h3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.h3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.h3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.h3.Location = New System.Drawing.Point(644, 347)
+        Me.h3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.h3.Name = "h3"
+        Me.h3.Size = New System.Drawing.Size(134, 36)
+        Me.h3.TabIndex = 58
+        Me.h3.Text = "?"
+        Me.h3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label41
+        '
+        Me.Label41.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label41.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label41.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label41.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label41.ForeColor = System.Drawing.Color.Black
+        Me.Label41.Location = New System.Drawing.Point(345, 348)
+        Me.Label41.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(52, 30)
+        Me.Label41.TabIndex = 59
+        Me.Label41.Text = "m"
+        Me.Label41.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label42
+        '
+        Me.Label42.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label42.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label42.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label42.Font = New System.Drawing.Font("MS UI Gothic", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label42.ForeColor = System.Drawing.Color.Black
+        Me.Label42.Location = New System.Drawing.Point(566, 348)
+        Me.Label42.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(52, 30)
+        Me.Label42.TabIndex = 60
+        Me.Label42.Text = "m"
+        Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label43
+        '
+        Me.Label43.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label43.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label43.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label43.ForeColor = System.Drawing.Color.Black
+        Me.Label43.Location = New System.Drawing.Point(787, 348)
+        Me.Label43.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(52, 30)
+        Me.Label43.TabIndex = 61
+        Me.Label43.Text = "m"
+        Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label28
+        '
+        Me.Label28.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label28.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label28.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label28.ForeColor = System.Drawing.Color.Black
+        Me.Label28.Location = New System.Drawing.Point(345, 300)
+        Me.Label28.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(52, 30)
+        Me.Label28.TabIndex = 62
+        Me.Label28.Text = "ｓ"
+        Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label26
+        '
+        Me.Label26.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label26.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label26.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label26.ForeColor = System.Drawing.Color.Black
+        Me.Label26.Location = New System.Drawing.Point(566, 300)
+        Me.Label26.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(52, 30)
+        Me.Label26.TabIndex = 63
+        Me.Label26.Text = "ｓ"
+        Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label30
+        '
+        Me.Label30.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label30.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label30.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label30.ForeColor = System.Drawing.Color.Black
+        Me.Label30.Location = New System.Drawing.Point(787, 300)
+        Me.Label30.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(52, 30)
+        Me.Label30.TabIndex = 64
+        Me.Label30.Text = "ｓ"
+        Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label13
+        '
+        Me.Label13.BackColor = System.Drawing.SystemColors.Window
+        Me.Label13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label13.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label13.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label13.ForeColor = System.Drawing.Color.Black
+        Me.Label13.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label13.Location = New System.Drawing.Point(345, 12)
+        Me.Label13.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(52, 30)
+        Me.Label13.TabIndex = 11
+        Me.Label13.Text = "cm"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'reset1
+        '
+        Me.reset1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.reset1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.reset1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.reset1.Location = New System.Drawing.Point(197, 539)
+        Me.reset1.Margin = New System.Windows.Forms.Padding(4)
+        Me.reset1.Name = "reset1"
+        Me.reset1.Size = New System.Drawing.Size(136, 40)
+        Me.reset1.TabIndex = 45
+        Me.reset1.Text = "リセット"
+        Me.reset1.UseVisualStyleBackColor = False
+        '
+        'reset2
+        '
+        Me.reset2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.reset2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.reset2.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.reset2.Location = New System.Drawing.Point(418, 539)
+        Me.reset2.Margin = New System.Windows.Forms.Padding(4)
+        Me.reset2.Name = "reset2"
+        Me.reset2.Size = New System.Drawing.Size(136, 40)
+        Me.reset2.TabIndex = 46
+        Me.reset2.Text = "リセット"
+        Me.reset2.UseVisualStyleBackColor = False
+        '
+        'keisan1
+        '
+        Me.keisan1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.keisan1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.keisan1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.keisan1.Location = New System.Drawing.Point(193, 483)
+        Me.keisan1.Margin = New System.Windows.Forms.Padding(0)
+        Me.keisan1.Name = "keisan1"
+        Me.keisan1.Size = New System.Drawing.Size(146, 44)
+        Me.keisan1.TabIndex = 7
+        Me.keisan1.Text = "計算１"
+        Me.keisan1.UseVisualStyleBackColor = False
+        '
+        'keisan2
+        '
+        Me.keisan2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.keisan2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.keisan2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.keisan2.Location = New System.Drawing.Point(414, 483)
+        Me.keisan2.Margin = New System.Windows.Forms.Padding(0)
+        Me.keisan2.Name = "keisan2"
+        Me.keisan2.Size = New System.Drawing.Size(146, 46)
+        Me.keisan2.TabIndex = 8
+        Me.keisan2.Text = "計算２"
+        Me.keisan2.UseVisualStyleBackColor = False
+        '
+        'keisan3
+        '
+        Me.keisan3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.keisan3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.keisan3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.keisan3.Location = New System.Drawing.Point(635, 483)
+        Me.keisan3.Margin = New System.Windows.Forms.Padding(0)
+        Me.keisan3.Name = "keisan3"
+        Me.keisan3.Size = New System.Drawing.Size(146, 46)
+        Me.keisan3.TabIndex = 9
+        Me.keisan3.Text = "計算３"
+        Me.keisan3.UseVisualStyleBackColor = False
+        '
+        'reset3
+        '
+        Me.reset3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.reset3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.reset3.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.reset3.Location = New System.Drawing.Point(639, 539)
+        Me.reset3.Margin = New System.Windows.Forms.Padding(4)
+        Me.reset3.Name = "reset3"
+        Me.reset3.Size = New System.Drawing.Size(136, 40)
+        Me.reset3.TabIndex = 47
+        Me.reset3.Text = "リセット"
+        Me.reset3.UseVisualStyleBackColor = False
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label12.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label12.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label12.Location = New System.Drawing.Point(3, 291)
+        Me.Label12.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(184, 44)
+        Me.Label12.TabIndex = 6
+        Me.Label12.Text = "最高点時間th"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label36
+        '
+        Me.Label36.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label36.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label36.Font = New System.Drawing.Font("MS UI Gothic", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label36.Location = New System.Drawing.Point(3, 387)
+        Me.Label36.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(184, 44)
+        Me.Label36.TabIndex = 65
+        Me.Label36.Text = "着地時間 tL"
+        Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label44
+        '
+        Me.Label44.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label44.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label44.Font = New System.Drawing.Font("MS UI Gothic", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label44.Location = New System.Drawing.Point(3, 435)
+        Me.Label44.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(184, 44)
+        Me.Label44.TabIndex = 66
+        Me.Label44.Text = "着地速度 vL"
+        Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'tL1
+        '
+        Me.tL1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.tL1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.tL1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tL1.Location = New System.Drawing.Point(202, 395)
+        Me.tL1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.tL1.Name = "tL1"
+        Me.tL1.Size = New System.Drawing.Size(134, 36)
+        Me.tL1.TabIndex = 67
+        Me.tL1.Text = "?"
+        Me.tL1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'tL2
+        '
+        Me.tL2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.tL2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.tL2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tL2.Location = New System.Drawing.Point(423, 395)
+        Me.tL2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.tL2.Name = "tL2"
+        Me.tL2.Size = New System.Drawing.Size(134, 36)
+        Me.tL2.TabIndex = 68
+        Me.tL2.Text = "?"
+        Me.tL2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'vL1
+        '
+        Me.vL1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.vL1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.vL1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.vL1.Location = New System.Drawing.Point(202, 443)
+        Me.vL1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.vL1.Name = "vL1"
+        Me.vL1.Size = New System.Drawing.Size(134, 36)
+        Me.vL1.TabIndex = 69
+        Me.vL1.Text = "?"
+        Me.vL1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'vL2
+        '
+        Me.vL2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.vL2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.vL2.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.vL2.Location = New System.Drawing.Point(423, 443)
+        Me.vL2.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.vL2.Name = "vL2"
+        Me.vL2.Size = New System.Drawing.Size(134, 36)
+        Me.vL2.TabIndex = 70
+        Me.vL2.Text = "?"
+        Me.vL2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'tL3
+        '
+        Me.tL3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.tL3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.tL3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.tL3.Location = New System.Drawing.Point(644, 395)
+        Me.tL3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.tL3.Name = "tL3"
+        Me.tL3.Size = New System.Drawing.Size(134, 36)
+        Me.tL3.TabIndex = 71
+        Me.tL3.Text = "?"
+        Me.tL3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label45
+        '
+        Me.Label45.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label45.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label45.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label45.ForeColor = System.Drawing.Color.Black
+        Me.Label45.Location = New System.Drawing.Point(345, 396)
+        Me.Label45.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(52, 30)
+        Me.Label45.TabIndex = 73
+        Me.Label45.Text = "ｓ"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label46
+        '
+        Me.Label46.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label46.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label46.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label46.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label46.ForeColor = System.Drawing.Color.Black
+        Me.Label46.Location = New System.Drawing.Point(566, 396)
+        Me.Label46.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(52, 30)
+        Me.Label46.TabIndex = 74
+        Me.Label46.Text = "ｓ"
+        Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label47
+        '
+        Me.Label47.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label47.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label47.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label47.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label47.ForeColor = System.Drawing.Color.Black
+        Me.Label47.Location = New System.Drawing.Point(787, 396)
+        Me.Label47.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(52, 30)
+        Me.Label47.TabIndex = 75
+        Me.Label47.Text = "ｓ"
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'vL3
+        '
+        Me.vL3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.vL3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.vL3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.vL3.Location = New System.Drawing.Point(644, 443)
+        Me.vL3.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.vL3.Name = "vL3"
+        Me.vL3.Size = New System.Drawing.Size(134, 36)
+        Me.vL3.TabIndex = 72
+        Me.vL3.Text = "?"
+        Me.vL3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label48
+        '
+        Me.Label48.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label48.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label48.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label48.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label48.ForeColor = System.Drawing.Color.Black
+        Me.Label48.Location = New System.Drawing.Point(345, 444)
+        Me.Label48.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(52, 30)
+        Me.Label48.TabIndex = 76
+        Me.Label48.Text = "m/s"
+        Me.Label48.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label49
+        '
+        Me.Label49.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label49.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label49.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label49.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label49.ForeColor = System.Drawing.Color.Black
+        Me.Label49.Location = New System.Drawing.Point(566, 444)
+        Me.Label49.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(52, 30)
+        Me.Label49.TabIndex = 77
+        Me.Label49.Text = "m/s"
+        Me.Label49.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label50
+        '
+        Me.Label50.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label50.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label50.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label50.ForeColor = System.Drawing.Color.Black
+        Me.Label50.Location = New System.Drawing.Point(787, 444)
+        Me.Label50.Margin = New System.Windows.Forms.Padding(0, 9, 4, 4)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(52, 30)
+        Me.Label50.TabIndex = 78
+        Me.Label50.Text = "m/s"
+        Me.Label50.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TableLayoutPanel2
+        '
+        Me.TableLayoutPanel2.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.OutsetDouble
+        Me.TableLayoutPanel2.ColumnCount = 4
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 22.40302!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.94034!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.5473!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 26.10934!))
+        Me.TableLayoutPanel2.Controls.Add(Me.Rname1, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Lname1, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.water, 3, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label3, 0, 0)
+        Me.TableLayoutPanel2.Location = New System.Drawing.Point(62, 110)
+        Me.TableLayoutPanel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
+        Me.TableLayoutPanel2.RowCount = 1
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(858, 51)
+        Me.TableLayoutPanel2.TabIndex = 3
+        '
+        'water
+        '
+        Me.water.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.water.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.water.Location = New System.Drawing.Point(637, 3)
+        Me.water.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.water.Name = "water"
+        Me.water.Size = New System.Drawing.Size(212, 42)
+        Me.water.TabIndex = 8
+        Me.water.Text = "水滴（雨滴）"
+        Me.water.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label3.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label3.Location = New System.Drawing.Point(7, 3)
+        Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(176, 42)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = "球体名"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'end1
+        '
+        Me.end1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.end1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.end1.Font = New System.Drawing.Font("MS UI Gothic", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.end1.Location = New System.Drawing.Point(1306, 9)
+        Me.end1.Margin = New System.Windows.Forms.Padding(4)
+        Me.end1.Name = "end1"
+        Me.end1.Size = New System.Drawing.Size(81, 54)
+        Me.end1.TabIndex = 10
+        Me.end1.Text = "End"
+        Me.end1.UseVisualStyleBackColor = False
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.k11Radio)
+        Me.GroupBox1.Controls.Add(Me.k3Radio)
+        Me.GroupBox1.Controls.Add(Me.k2Radio)
+        Me.GroupBox1.Controls.Add(Me.k1Radio)
+        Me.GroupBox1.Controls.Add(Me.k0Radio)
+        Me.GroupBox1.Controls.Add(Me.RadioButton1)
+        Me.GroupBox1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(1005, 633)
+        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(4)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(4)
+        Me.GroupBox1.Size = New System.Drawing.Size(282, 222)
+        Me.GroupBox1.TabIndex = 11
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "抵抗係数を0にしてみる"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label5.Location = New System.Drawing.Point(9, 176)
+        Me.Label5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(236, 40)
+        Me.Label5.TabIndex = 6
+        Me.Label5.Text = "水滴は直径0.287mm以上で" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "慣性抵抗が主となる"
+        '
+        'k11Radio
+        '
+        Me.k11Radio.AutoSize = True
+        Me.k11Radio.Location = New System.Drawing.Point(18, 88)
+        Me.k11Radio.Margin = New System.Windows.Forms.Padding(4)
+        Me.k11Radio.Name = "k11Radio"
+        Me.k11Radio.Size = New System.Drawing.Size(244, 27)
+        Me.k11Radio.TabIndex = 5
+        Me.k11Radio.Text = "k1=0（粘性抵抗無視）"
+        Me.k11Radio.UseVisualStyleBackColor = True
+        '
+        'k3Radio
+        '
+        Me.k3Radio.AutoSize = True
+        Me.k3Radio.Location = New System.Drawing.Point(18, 142)
+        Me.k3Radio.Margin = New System.Windows.Forms.Padding(4)
+        Me.k3Radio.Name = "k3Radio"
+        Me.k3Radio.Size = New System.Drawing.Size(209, 27)
+        Me.k3Radio.TabIndex = 4
+        Me.k3Radio.Text = "Σk=0（真空落下）"
+        Me.k3Radio.UseVisualStyleBackColor = True
+        '
+        'k2Radio
+        '
+        Me.k2Radio.AutoSize = True
+        Me.k2Radio.Location = New System.Drawing.Point(18, 118)
+        Me.k2Radio.Margin = New System.Windows.Forms.Padding(4)
+        Me.k2Radio.Name = "k2Radio"
+        Me.k2Radio.Size = New System.Drawing.Size(244, 27)
+        Me.k2Radio.TabIndex = 3
+        Me.k2Radio.Text = "k2=0（慣性抵抗無視）"
+        Me.k2Radio.UseVisualStyleBackColor = True
+        '
+        'k1Radio
+        '
+        Me.k1Radio.AutoSize = True
+        Me.k1Radio.Location = New System.Drawing.Point(63, -148)
+        Me.k1Radio.Margin = New System.Windows.Forms.Padding(4)
+        Me.k1Radio.Name = "k1Radio"
+        Me.k1Radio.Size = New System.Drawing.Size(244, 27)
+        Me.k1Radio.TabIndex = 2
+        Me.k1Radio.Text = "k1=0（粘性抵抗無視）"
+        Me.k1Radio.UseVisualStyleBackColor = True
+        '
+        'k0Radio
+        '
+        Me.k0Radio.AutoSize = True
+        Me.k0Radio.Location = New System.Drawing.Point(20, 57)
+        Me.k0Radio.Margin = New System.Windows.Forms.Padding(4)
+        Me.k0Radio.Name = "k0Radio"
+        Me.k0Radio.Size = New System.Drawing.Size(198, 27)
+        Me.k0Radio.TabIndex = 1
+        Me.k0Radio.Text = "k0=0（浮力無視）"
+        Me.k0Radio.UseVisualStyleBackColor = True
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Checked = True
+        Me.RadioButton1.Location = New System.Drawing.Point(18, 32)
+        Me.RadioButton1.Margin = New System.Windows.Forms.Padding(4)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(247, 27)
+        Me.RadioButton1.TabIndex = 0
+        Me.RadioButton1.TabStop = True
+        Me.RadioButton1.Text = "0にしない（全抵抗あり）"
+        Me.RadioButton1.UseVisualStyleBackColor = True
+        '
+        'kyuutairei
+        '
+        Me.kyuutairei.BackColor = System.Drawing.Color.PeachPuff
+        Me.kyuutairei.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.kyuutairei.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.kyuutairei.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.kyuutairei.Location = New System.Drawing.Point(711, 68)
+        Me.kyuutairei.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.kyuutairei.Name = "kyuutairei"
+        Me.kyuutairei.Size = New System.Drawing.Size(190, 36)
+        Me.kyuutairei.TabIndex = 17
+        Me.kyuutairei.Text = "球体例データ表示"
+        Me.kyuutairei.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'kyuutai
+        '
+        Me.kyuutai.BackColor = System.Drawing.Color.White
+        Me.kyuutai.Font = New System.Drawing.Font("MS UI Gothic", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.kyuutai.ForeColor = System.Drawing.Color.Red
+        Me.kyuutai.Location = New System.Drawing.Point(987, 78)
+        Me.kyuutai.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.kyuutai.Name = "kyuutai"
+        Me.kyuutai.Size = New System.Drawing.Size(458, 52)
+        Me.kyuutai.TabIndex = 18
+        Me.kyuutai.Text = " 表に挿入する場合は右端のL or Rをクリック " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "   ーー下の表を閉じるときはここをクリックーー" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.kyuutai.Visible = False
+        '
+        '投げ下ろしへ
+        '
+        Me.投げ下ろしへ.BackColor = System.Drawing.Color.PeachPuff
+        Me.投げ下ろしへ.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.投げ下ろしへ.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.投げ下ろしへ.Location = New System.Drawing.Point(318, 8)
+        Me.投げ下ろしへ.Margin = New System.Windows.Forms.Padding(4)
+        Me.投げ下ろしへ.Name = "投げ下ろしへ"
+        Me.投げ下ろしへ.Size = New System.Drawing.Size(141, 52)
+        Me.投げ下ろしへ.TabIndex = 22
+        Me.投げ下ろしへ.Text = "投げ下ろしへ"
+        Me.投げ下ろしへ.UseVisualStyleBackColor = False
+        '
+        'vtfig
+        '
+        Me.vtfig.BackColor = System.Drawing.Color.PeachPuff
+        Me.vtfig.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.vtfig.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.vtfig.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.vtfig.Location = New System.Drawing.Point(326, 66)
+        Me.vtfig.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.vtfig.Name = "vtfig"
+        Me.vtfig.Size = New System.Drawing.Size(143, 38)
+        Me.vtfig.TabIndex = 32
+        Me.vtfig.Text = "v-t 図表示"
+        Me.vtfig.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ytfig
+        '
+        Me.ytfig.BackColor = System.Drawing.Color.PeachPuff
+        Me.ytfig.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ytfig.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ytfig.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.ytfig.Location = New System.Drawing.Point(531, 68)
+        Me.ytfig.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.ytfig.Name = "ytfig"
+        Me.ytfig.Size = New System.Drawing.Size(143, 36)
+        Me.ytfig.TabIndex = 33
+        Me.ytfig.Text = "y-t 図表示"
+        Me.ytfig.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'table1
+        '
+        Me.table1.BackColor = System.Drawing.Color.White
+        Me.table1.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
+        Me.table1.ColumnCount = 5
+        Me.table1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 36.0!))
+        Me.table1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.table1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.table1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.0!))
+        Me.table1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.0!))
+        Me.table1.Controls.Add(Me.dd11, 0, 11)
+        Me.table1.Controls.Add(Me.dname11, 0, 11)
+        Me.table1.Controls.Add(Me.R1, 4, 1)
+        Me.table1.Controls.Add(Me.L1, 3, 1)
+        Me.table1.Controls.Add(Me.dm1, 2, 1)
+        Me.table1.Controls.Add(Me.dd1, 1, 1)
+        Me.table1.Controls.Add(Me.Label31, 0, 0)
+        Me.table1.Controls.Add(Me.Label32, 1, 0)
+        Me.table1.Controls.Add(Me.Label33, 2, 0)
+        Me.table1.Controls.Add(Me.Label34, 3, 0)
+        Me.table1.Controls.Add(Me.dname1, 0, 1)
+        Me.table1.Controls.Add(Me.dname3, 0, 3)
+        Me.table1.Controls.Add(Me.dname4, 0, 4)
+        Me.table1.Controls.Add(Me.dname5, 0, 5)
+        Me.table1.Controls.Add(Me.dname6, 0, 6)
+        Me.table1.Controls.Add(Me.dname7, 0, 7)
+        Me.table1.Controls.Add(Me.dd2, 1, 2)
+        Me.table1.Controls.Add(Me.dd3, 1, 3)
+        Me.table1.Controls.Add(Me.dd4, 1, 4)
+        Me.table1.Controls.Add(Me.dd5, 1, 5)
+        Me.table1.Controls.Add(Me.dd6, 1, 6)
+        Me.table1.Controls.Add(Me.dd7, 1, 7)
+        Me.table1.Controls.Add(Me.dd8, 1, 8)
+        Me.table1.Controls.Add(Me.dm2, 2, 2)
+        Me.table1.Controls.Add(Me.dm3, 2, 3)
+        Me.table1.Controls.Add(Me.dname9, 0, 9)
+        Me.table1.Controls.Add(Me.dm5, 2, 5)
+        Me.table1.Controls.Add(Me.dm4, 2, 4)
+        Me.table1.Controls.Add(Me.dm6, 2, 6)
+        Me.table1.Controls.Add(Me.dm7, 2, 7)
+        Me.table1.Controls.Add(Me.dm8, 2, 8)
+        Me.table1.Controls.Add(Me.L2, 3, 2)
+        Me.table1.Controls.Add(Me.L3, 3, 3)
+        Me.table1.Controls.Add(Me.L5, 3, 5)
+        Me.table1.Controls.Add(Me.L6, 3, 6)
+        Me.table1.Controls.Add(Me.L7, 3, 7)
+        Me.table1.Controls.Add(Me.R2, 4, 2)
+        Me.table1.Controls.Add(Me.R3, 4, 3)
+        Me.table1.Controls.Add(Me.R4, 4, 4)
+        Me.table1.Controls.Add(Me.R5, 4, 5)
+        Me.table1.Controls.Add(Me.R6, 4, 6)
+        Me.table1.Controls.Add(Me.R7, 4, 7)
+        Me.table1.Controls.Add(Me.R8, 4, 8)
+        Me.table1.Controls.Add(Me.L4, 3, 4)
+        Me.table1.Controls.Add(Me.L8, 3, 8)
+        Me.table1.Controls.Add(Me.Label35, 4, 0)
+        Me.table1.Controls.Add(Me.dname8, 0, 8)
+        Me.table1.Controls.Add(Me.dname10, 0, 10)
+        Me.table1.Controls.Add(Me.dm10, 2, 10)
+        Me.table1.Controls.Add(Me.R10, 4, 10)
+        Me.table1.Controls.Add(Me.L9, 3, 9)
+        Me.table1.Controls.Add(Me.R9, 4, 9)
+        Me.table1.Controls.Add(Me.dm9, 2, 9)
+        Me.table1.Controls.Add(Me.dd9, 1, 9)
+        Me.table1.Controls.Add(Me.L10, 3, 10)
+        Me.table1.Controls.Add(Me.dname2, 0, 2)
+        Me.table1.Controls.Add(Me.dd10, 1, 10)
+        Me.table1.Controls.Add(Me.L11, 2, 11)
+        Me.table1.Controls.Add(Me.dm11, 2, 11)
+        Me.table1.Controls.Add(Me.R11, 4, 11)
+        Me.table1.Location = New System.Drawing.Point(1077, 140)
+        Me.table1.Margin = New System.Windows.Forms.Padding(4)
+        Me.table1.Name = "table1"
+        Me.table1.RowCount = 12
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 12.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 8.0!))
+        Me.table1.Size = New System.Drawing.Size(459, 496)
+        Me.table1.TabIndex = 34
+        Me.table1.Visible = False
+        '
+        'dd11
+        '
+        Me.dd11.Location = New System.Drawing.Point(169, 449)
+        Me.dd11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd11.Name = "dd11"
+        Me.dd11.Size = New System.Drawing.Size(74, 45)
+        Me.dd11.TabIndex = 37
+        Me.dd11.Text = "3.5"
+        Me.dd11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname11
+        '
+        Me.dname11.Location = New System.Drawing.Point(5, 449)
+        Me.dname11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname11.Name = "dname11"
+        Me.dname11.Size = New System.Drawing.Size(140, 45)
+        Me.dname11.TabIndex = 34
+        Me.dname11.Text = "スーパーボール"
+        Me.dname11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R1
+        '
+        Me.R1.BackColor = System.Drawing.Color.Bisque
+        Me.R1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R1.Location = New System.Drawing.Point(406, 59)
+        Me.R1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R1.Name = "R1"
+        Me.R1.Size = New System.Drawing.Size(44, 34)
+        Me.R1.TabIndex = 9
+        Me.R1.Text = "R1"
+        Me.R1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L1
+        '
+        Me.L1.BackColor = System.Drawing.Color.Bisque
+        Me.L1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L1.Location = New System.Drawing.Point(351, 59)
+        Me.L1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L1.Name = "L1"
+        Me.L1.Size = New System.Drawing.Size(40, 34)
+        Me.L1.TabIndex = 8
+        Me.L1.Text = "L1"
+        Me.L1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm1
+        '
+        Me.dm1.Location = New System.Drawing.Point(260, 59)
+        Me.dm1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm1.Name = "dm1"
+        Me.dm1.Size = New System.Drawing.Size(74, 34)
+        Me.dm1.TabIndex = 7
+        Me.dm1.Text = "2.7"
+        Me.dm1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd1
+        '
+        Me.dd1.Location = New System.Drawing.Point(169, 59)
+        Me.dd1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd1.Name = "dd1"
+        Me.dd1.Size = New System.Drawing.Size(74, 34)
+        Me.dd1.TabIndex = 6
+        Me.dd1.Text = "4.0"
+        Me.dd1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label31
+        '
+        Me.Label31.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label31.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label31.Location = New System.Drawing.Point(5, 1)
+        Me.Label31.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(155, 57)
+        Me.Label31.TabIndex = 0
+        Me.Label31.Text = "球体名"
+        Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label32
+        '
+        Me.Label32.Location = New System.Drawing.Point(169, 1)
+        Me.Label32.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(74, 52)
+        Me.Label32.TabIndex = 1
+        Me.Label32.Text = "直径 cm"
+        Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label33
+        '
+        Me.Label33.Location = New System.Drawing.Point(260, 1)
+        Me.Label33.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(74, 52)
+        Me.Label33.TabIndex = 2
+        Me.Label33.Text = "質量 g"
+        Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label34
+        '
+        Me.Label34.BackColor = System.Drawing.Color.Bisque
+        Me.Label34.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label34.Location = New System.Drawing.Point(351, 1)
+        Me.Label34.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(40, 52)
+        Me.Label34.TabIndex = 3
+        Me.Label34.Text = "左側挿入"
+        Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname1
+        '
+        Me.dname1.Location = New System.Drawing.Point(5, 59)
+        Me.dname1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname1.Name = "dname1"
+        Me.dname1.Size = New System.Drawing.Size(140, 34)
+        Me.dname1.TabIndex = 5
+        Me.dname1.Text = "ピンポン球-new"
+        Me.dname1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname3
+        '
+        Me.dname3.Location = New System.Drawing.Point(5, 137)
+        Me.dname3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname3.Name = "dname3"
+        Me.dname3.Size = New System.Drawing.Size(140, 34)
+        Me.dname3.TabIndex = 11
+        Me.dname3.Text = "ビー玉"
+        Me.dname3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname4
+        '
+        Me.dname4.Location = New System.Drawing.Point(5, 176)
+        Me.dname4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname4.Name = "dname4"
+        Me.dname4.Size = New System.Drawing.Size(140, 34)
+        Me.dname4.TabIndex = 12
+        Me.dname4.Text = "野球ボール"
+        Me.dname4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname5
+        '
+        Me.dname5.Location = New System.Drawing.Point(5, 215)
+        Me.dname5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname5.Name = "dname5"
+        Me.dname5.Size = New System.Drawing.Size(140, 34)
+        Me.dname5.TabIndex = 13
+        Me.dname5.Text = "テニスボール"
+        Me.dname5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname6
+        '
+        Me.dname6.Location = New System.Drawing.Point(5, 254)
+        Me.dname6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname6.Name = "dname6"
+        Me.dname6.Size = New System.Drawing.Size(140, 34)
+        Me.dname6.TabIndex = 14
+        Me.dname6.Text = "バスケットボール"
+        Me.dname6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname7
+        '
+        Me.dname7.Location = New System.Drawing.Point(5, 293)
+        Me.dname7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname7.Name = "dname7"
+        Me.dname7.Size = New System.Drawing.Size(140, 34)
+        Me.dname7.TabIndex = 15
+        Me.dname7.Text = "バレーボール"
+        Me.dname7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd2
+        '
+        Me.dd2.Location = New System.Drawing.Point(169, 98)
+        Me.dd2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd2.Name = "dd2"
+        Me.dd2.Size = New System.Drawing.Size(74, 33)
+        Me.dd2.TabIndex = 18
+        Me.dd2.Text = "3.8"
+        Me.dd2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd3
+        '
+        Me.dd3.Location = New System.Drawing.Point(169, 137)
+        Me.dd3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd3.Name = "dd3"
+        Me.dd3.Size = New System.Drawing.Size(74, 34)
+        Me.dd3.TabIndex = 19
+        Me.dd3.Text = "1.7"
+        Me.dd3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd4
+        '
+        Me.dd4.Location = New System.Drawing.Point(169, 176)
+        Me.dd4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd4.Name = "dd4"
+        Me.dd4.Size = New System.Drawing.Size(74, 34)
+        Me.dd4.TabIndex = 20
+        Me.dd4.Text = "7.4"
+        Me.dd4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd5
+        '
+        Me.dd5.Location = New System.Drawing.Point(169, 215)
+        Me.dd5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd5.Name = "dd5"
+        Me.dd5.Size = New System.Drawing.Size(74, 34)
+        Me.dd5.TabIndex = 21
+        Me.dd5.Text = "6.7"
+        Me.dd5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd6
+        '
+        Me.dd6.Location = New System.Drawing.Point(169, 254)
+        Me.dd6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd6.Name = "dd6"
+        Me.dd6.Size = New System.Drawing.Size(74, 34)
+        Me.dd6.TabIndex = 22
+        Me.dd6.Text = "24.5"
+        Me.dd6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd7
+        '
+        Me.dd7.Location = New System.Drawing.Point(169, 293)
+        Me.dd7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd7.Name = "dd7"
+        Me.dd7.Size = New System.Drawing.Size(74, 34)
+        Me.dd7.TabIndex = 23
+        Me.dd7.Text = "21.0"
+        Me.dd7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd8
+        '
+        Me.dd8.Location = New System.Drawing.Point(169, 332)
+        Me.dd8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd8.Name = "dd8"
+        Me.dd8.Size = New System.Drawing.Size(74, 34)
+        Me.dd8.TabIndex = 24
+        Me.dd8.Text = "4.3"
+        Me.dd8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm2
+        '
+        Me.dm2.Location = New System.Drawing.Point(260, 98)
+        Me.dm2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm2.Name = "dm2"
+        Me.dm2.Size = New System.Drawing.Size(74, 33)
+        Me.dm2.TabIndex = 26
+        Me.dm2.Text = "2.5"
+        Me.dm2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm3
+        '
+        Me.dm3.Location = New System.Drawing.Point(260, 137)
+        Me.dm3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm3.Name = "dm3"
+        Me.dm3.Size = New System.Drawing.Size(74, 34)
+        Me.dm3.TabIndex = 27
+        Me.dm3.Text = "6.54"
+        Me.dm3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname9
+        '
+        Me.dname9.Location = New System.Drawing.Point(5, 371)
+        Me.dname9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname9.Name = "dname9"
+        Me.dname9.Size = New System.Drawing.Size(140, 34)
+        Me.dname9.TabIndex = 17
+        Me.dname9.Text = "ボーリング球"
+        Me.dname9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm5
+        '
+        Me.dm5.Location = New System.Drawing.Point(260, 215)
+        Me.dm5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm5.Name = "dm5"
+        Me.dm5.Size = New System.Drawing.Size(74, 38)
+        Me.dm5.TabIndex = 28
+        Me.dm5.Text = "58"
+        Me.dm5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm4
+        '
+        Me.dm4.Location = New System.Drawing.Point(260, 176)
+        Me.dm4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm4.Name = "dm4"
+        Me.dm4.Size = New System.Drawing.Size(74, 34)
+        Me.dm4.TabIndex = 28
+        Me.dm4.Text = "145"
+        Me.dm4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm6
+        '
+        Me.dm6.Location = New System.Drawing.Point(260, 254)
+        Me.dm6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm6.Name = "dm6"
+        Me.dm6.Size = New System.Drawing.Size(74, 34)
+        Me.dm6.TabIndex = 28
+        Me.dm6.Text = "600"
+        Me.dm6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm7
+        '
+        Me.dm7.Location = New System.Drawing.Point(260, 293)
+        Me.dm7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm7.Name = "dm7"
+        Me.dm7.Size = New System.Drawing.Size(74, 34)
+        Me.dm7.TabIndex = 28
+        Me.dm7.Text = "270"
+        Me.dm7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm8
+        '
+        Me.dm8.Location = New System.Drawing.Point(260, 332)
+        Me.dm8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm8.Name = "dm8"
+        Me.dm8.Size = New System.Drawing.Size(74, 34)
+        Me.dm8.TabIndex = 28
+        Me.dm8.Text = "46"
+        Me.dm8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L2
+        '
+        Me.L2.BackColor = System.Drawing.Color.Bisque
+        Me.L2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L2.Location = New System.Drawing.Point(351, 98)
+        Me.L2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L2.Name = "L2"
+        Me.L2.Size = New System.Drawing.Size(40, 33)
+        Me.L2.TabIndex = 8
+        Me.L2.Text = "L2"
+        Me.L2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L3
+        '
+        Me.L3.BackColor = System.Drawing.Color.Bisque
+        Me.L3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L3.Location = New System.Drawing.Point(351, 137)
+        Me.L3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L3.Name = "L3"
+        Me.L3.Size = New System.Drawing.Size(40, 34)
+        Me.L3.TabIndex = 8
+        Me.L3.Text = "L3"
+        Me.L3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L5
+        '
+        Me.L5.BackColor = System.Drawing.Color.Bisque
+        Me.L5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L5.Location = New System.Drawing.Point(351, 215)
+        Me.L5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L5.Name = "L5"
+        Me.L5.Size = New System.Drawing.Size(40, 34)
+        Me.L5.TabIndex = 8
+        Me.L5.Text = "L5"
+        Me.L5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L6
+        '
+        Me.L6.BackColor = System.Drawing.Color.Bisque
+        Me.L6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L6.Location = New System.Drawing.Point(351, 254)
+        Me.L6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L6.Name = "L6"
+        Me.L6.Size = New System.Drawing.Size(40, 34)
+        Me.L6.TabIndex = 8
+        Me.L6.Text = "L6"
+        Me.L6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L7
+        '
+        Me.L7.BackColor = System.Drawing.Color.Bisque
+        Me.L7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L7.Location = New System.Drawing.Point(351, 293)
+        Me.L7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L7.Name = "L7"
+        Me.L7.Size = New System.Drawing.Size(40, 34)
+        Me.L7.TabIndex = 8
+        Me.L7.Text = "L7"
+        Me.L7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R2
+        '
+        Me.R2.BackColor = System.Drawing.Color.Bisque
+        Me.R2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R2.Location = New System.Drawing.Point(406, 98)
+        Me.R2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R2.Name = "R2"
+        Me.R2.Size = New System.Drawing.Size(44, 33)
+        Me.R2.TabIndex = 9
+        Me.R2.Text = "R2"
+        Me.R2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R3
+        '
+        Me.R3.BackColor = System.Drawing.Color.Bisque
+        Me.R3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R3.Location = New System.Drawing.Point(406, 137)
+        Me.R3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R3.Name = "R3"
+        Me.R3.Size = New System.Drawing.Size(44, 34)
+        Me.R3.TabIndex = 9
+        Me.R3.Text = "R3"
+        Me.R3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R4
+        '
+        Me.R4.BackColor = System.Drawing.Color.Bisque
+        Me.R4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R4.Location = New System.Drawing.Point(406, 176)
+        Me.R4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R4.Name = "R4"
+        Me.R4.Size = New System.Drawing.Size(44, 34)
+        Me.R4.TabIndex = 9
+        Me.R4.Text = "R4"
+        Me.R4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R5
+        '
+        Me.R5.BackColor = System.Drawing.Color.Bisque
+        Me.R5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R5.Location = New System.Drawing.Point(406, 215)
+        Me.R5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R5.Name = "R5"
+        Me.R5.Size = New System.Drawing.Size(44, 34)
+        Me.R5.TabIndex = 9
+        Me.R5.Text = "R5"
+        Me.R5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R6
+        '
+        Me.R6.BackColor = System.Drawing.Color.Bisque
+        Me.R6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R6.Location = New System.Drawing.Point(406, 254)
+        Me.R6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R6.Name = "R6"
+        Me.R6.Size = New System.Drawing.Size(44, 34)
+        Me.R6.TabIndex = 9
+        Me.R6.Text = "R6"
+        Me.R6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R7
+        '
+        Me.R7.BackColor = System.Drawing.Color.Bisque
+        Me.R7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R7.Location = New System.Drawing.Point(406, 293)
+        Me.R7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R7.Name = "R7"
+        Me.R7.Size = New System.Drawing.Size(44, 34)
+        Me.R7.TabIndex = 9
+        Me.R7.Text = "R7"
+        Me.R7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R8
+        '
+        Me.R8.BackColor = System.Drawing.Color.Bisque
+        Me.R8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.R8.Location = New System.Drawing.Point(406, 332)
+        Me.R8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R8.Name = "R8"
+        Me.R8.Size = New System.Drawing.Size(44, 34)
+        Me.R8.TabIndex = 9
+        Me.R8.Text = "R8"
+        Me.R8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L4
+        '
+        Me.L4.BackColor = System.Drawing.Color.Bisque
+        Me.L4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L4.Location = New System.Drawing.Point(351, 176)
+        Me.L4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L4.Name = "L4"
+        Me.L4.Size = New System.Drawing.Size(40, 34)
+        Me.L4.TabIndex = 8
+        Me.L4.Text = "L4"
+        Me.L4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L8
+        '
+        Me.L8.BackColor = System.Drawing.Color.Bisque
+        Me.L8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.L8.Location = New System.Drawing.Point(351, 332)
+        Me.L8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L8.Name = "L8"
+        Me.L8.Size = New System.Drawing.Size(40, 34)
+        Me.L8.TabIndex = 8
+        Me.L8.Text = "L8"
+        Me.L8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label35
+        '
+        Me.Label35.BackColor = System.Drawing.Color.Bisque
+        Me.Label35.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label35.Location = New System.Drawing.Point(406, 1)
+        Me.Label35.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(44, 52)
+        Me.Label35.TabIndex = 4
+        Me.Label35.Text = "中央挿入"
+        Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname8
+        '
+        Me.dname8.Location = New System.Drawing.Point(5, 332)
+        Me.dname8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname8.Name = "dname8"
+        Me.dname8.Size = New System.Drawing.Size(140, 34)
+        Me.dname8.TabIndex = 16
+        Me.dname8.Text = "ゴルフボール"
+        Me.dname8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname10
+        '
+        Me.dname10.Location = New System.Drawing.Point(5, 410)
+        Me.dname10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname10.Name = "dname10"
+        Me.dname10.Size = New System.Drawing.Size(140, 34)
+        Me.dname10.TabIndex = 29
+        Me.dname10.Text = "パチンコ球"
+        Me.dname10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm10
+        '
+        Me.dm10.Location = New System.Drawing.Point(260, 410)
+        Me.dm10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm10.Name = "dm10"
+        Me.dm10.Size = New System.Drawing.Size(74, 34)
+        Me.dm10.TabIndex = 31
+        Me.dm10.Text = "1.1"
+        Me.dm10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R10
+        '
+        Me.R10.BackColor = System.Drawing.Color.Bisque
+        Me.R10.Location = New System.Drawing.Point(406, 410)
+        Me.R10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R10.Name = "R10"
+        Me.R10.Size = New System.Drawing.Size(40, 34)
+        Me.R10.TabIndex = 33
+        Me.R10.Text = "R10"
+        Me.R10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L9
+        '
+        Me.L9.BackColor = System.Drawing.Color.Bisque
+        Me.L9.Location = New System.Drawing.Point(351, 371)
+        Me.L9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L9.Name = "L9"
+        Me.L9.Size = New System.Drawing.Size(40, 34)
+        Me.L9.TabIndex = 8
+        Me.L9.Text = "L9"
+        Me.L9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R9
+        '
+        Me.R9.BackColor = System.Drawing.Color.Bisque
+        Me.R9.Location = New System.Drawing.Point(406, 371)
+        Me.R9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R9.Name = "R9"
+        Me.R9.Size = New System.Drawing.Size(44, 34)
+        Me.R9.TabIndex = 9
+        Me.R9.Text = "R9"
+        Me.R9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm9
+        '
+        Me.dm9.Location = New System.Drawing.Point(260, 371)
+        Me.dm9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm9.Name = "dm9"
+        Me.dm9.Size = New System.Drawing.Size(74, 34)
+        Me.dm9.TabIndex = 28
+        Me.dm9.Text = "2721"
+        Me.dm9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd9
+        '
+        Me.dd9.Location = New System.Drawing.Point(169, 371)
+        Me.dd9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd9.Name = "dd9"
+        Me.dd9.Size = New System.Drawing.Size(74, 34)
+        Me.dd9.TabIndex = 25
+        Me.dd9.Text = "21.8"
+        Me.dd9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L10
+        '
+        Me.L10.BackColor = System.Drawing.Color.Bisque
+        Me.L10.Location = New System.Drawing.Point(351, 410)
+        Me.L10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L10.Name = "L10"
+        Me.L10.Size = New System.Drawing.Size(40, 34)
+        Me.L10.TabIndex = 33
+        Me.L10.Text = "L10"
+        Me.L10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dname2
+        '
+        Me.dname2.Location = New System.Drawing.Point(5, 98)
+        Me.dname2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dname2.Name = "dname2"
+        Me.dname2.Size = New System.Drawing.Size(140, 32)
+        Me.dname2.TabIndex = 35
+        Me.dname2.Text = "ピンポン球-old"
+        Me.dname2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dd10
+        '
+        Me.dd10.Location = New System.Drawing.Point(169, 410)
+        Me.dd10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dd10.Name = "dd10"
+        Me.dd10.Size = New System.Drawing.Size(74, 34)
+        Me.dd10.TabIndex = 30
+        Me.dd10.Text = "5.5"
+        Me.dd10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'L11
+        '
+        Me.L11.BackColor = System.Drawing.Color.Bisque
+        Me.L11.Location = New System.Drawing.Point(351, 449)
+        Me.L11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.L11.Name = "L11"
+        Me.L11.Size = New System.Drawing.Size(45, 45)
+        Me.L11.TabIndex = 36
+        Me.L11.Text = "L11"
+        Me.L11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'dm11
+        '
+        Me.dm11.Location = New System.Drawing.Point(260, 449)
+        Me.dm11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.dm11.Name = "dm11"
+        Me.dm11.Size = New System.Drawing.Size(74, 45)
+        Me.dm11.TabIndex = 38
+        Me.dm11.Text = "20"
+        Me.dm11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'R11
+        '
+        Me.R11.BackColor = System.Drawing.Color.Bisque
+        Me.R11.Location = New System.Drawing.Point(406, 449)
+        Me.R11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.R11.Name = "R11"
+        Me.R11.Size = New System.Drawing.Size(45, 45)
+        Me.R11.TabIndex = 39
+        Me.R11.Text = "R11"
+        Me.R11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'gHlabel
+        '
+        Me.gHlabel.BackColor = System.Drawing.Color.PeachPuff
+        Me.gHlabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.gHlabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.gHlabel.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.gHlabel.Location = New System.Drawing.Point(70, 776)
+        Me.gHlabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.gHlabel.Name = "gHlabel"
+        Me.gHlabel.Size = New System.Drawing.Size(266, 38)
+        Me.gHlabel.TabIndex = 40
+        Me.gHlabel.Text = "高さｈから v0,t0 を求める"
+        Me.gHlabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'gH
+        '
+        Me.gH.BackColor = System.Drawing.Color.White
+        Me.gH.Controls.Add(Me.closegH)
+        Me.gH.Controls.Add(Me.TableLayoutPanel3)
+        Me.gH.Controls.Add(Me.Label54)
+        Me.gH.Controls.Add(Me.Label55)
+        Me.gH.Location = New System.Drawing.Point(984, 116)
+        Me.gH.Margin = New System.Windows.Forms.Padding(4)
+        Me.gH.Name = "gH"
+        Me.gH.Padding = New System.Windows.Forms.Padding(4)
+        Me.gH.Size = New System.Drawing.Size(336, 470)
+        Me.gH.TabIndex = 41
+        Me.gH.TabStop = False
+        '
+        'closegH
+        '
+        Me.closegH.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.closegH.ForeColor = System.Drawing.Color.Red
+        Me.closegH.Location = New System.Drawing.Point(80, 408)
+        Me.closegH.Margin = New System.Windows.Forms.Padding(4)
+        Me.closegH.Name = "closegH"
+        Me.closegH.Size = New System.Drawing.Size(159, 44)
+        Me.closegH.TabIndex = 44
+        Me.closegH.Text = "この欄を閉じる"
+        Me.closegH.UseVisualStyleBackColor = True
+        '
+        'TableLayoutPanel3
+        '
+        Me.TableLayoutPanel3.BackColor = System.Drawing.Color.White
+        Me.TableLayoutPanel3.ColumnCount = 2
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 60.0!))
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
+        Me.TableLayoutPanel3.Controls.Add(Me.vtxt, 1, 2)
+        Me.TableLayoutPanel3.Controls.Add(Me.ttxt, 1, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.Label51, 0, 2)
+        Me.TableLayoutPanel3.Controls.Add(Me.Label52, 0, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.Label53, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.htxt, 1, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.fallcalc, 1, 3)
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(30, 144)
+        Me.TableLayoutPanel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
+        Me.TableLayoutPanel3.RowCount = 4
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(282, 255)
+        Me.TableLayoutPanel3.TabIndex = 40
+        '
+        'vtxt
+        '
+        Me.vtxt.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.vtxt.Location = New System.Drawing.Point(173, 136)
+        Me.vtxt.Margin = New System.Windows.Forms.Padding(4, 10, 4, 4)
+        Me.vtxt.Name = "vtxt"
+        Me.vtxt.Size = New System.Drawing.Size(103, 31)
+        Me.vtxt.TabIndex = 41
+        Me.vtxt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ttxt
+        '
+        Me.ttxt.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.ttxt.Location = New System.Drawing.Point(173, 73)
+        Me.ttxt.Margin = New System.Windows.Forms.Padding(4, 10, 4, 4)
+        Me.ttxt.Name = "ttxt"
+        Me.ttxt.Size = New System.Drawing.Size(103, 31)
+        Me.ttxt.TabIndex = 40
+        Me.ttxt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label51
+        '
+        Me.Label51.BackColor = System.Drawing.Color.Linen
+        Me.Label51.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label51.Location = New System.Drawing.Point(4, 126)
+        Me.Label51.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(159, 56)
+        Me.Label51.TabIndex = 38
+        Me.Label51.Text = "投げ上げ速度:m/s"
+        Me.Label51.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label52
+        '
+        Me.Label52.BackColor = System.Drawing.Color.Yellow
+        Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label52.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label52.Location = New System.Drawing.Point(4, 0)
+        Me.Label52.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(159, 48)
+        Me.Label52.TabIndex = 0
+        Me.Label52.Text = "上昇高さ ：m"
+        Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.Linen
+        Me.Label53.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label53.Location = New System.Drawing.Point(4, 63)
+        Me.Label53.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(159, 56)
+        Me.Label53.TabIndex = 1
+        Me.Label53.Text = "上昇時間 ：s"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'htxt
+        '
+        Me.htxt.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.htxt.Location = New System.Drawing.Point(173, 10)
+        Me.htxt.Margin = New System.Windows.Forms.Padding(4, 10, 4, 4)
+        Me.htxt.Name = "htxt"
+        Me.htxt.Size = New System.Drawing.Size(103, 31)
+        Me.htxt.TabIndex = 39
+        Me.htxt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'fallcalc
+        '
+        Me.fallcalc.BackColor = System.Drawing.Color.PeachPuff
+        Me.fallcalc.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.fallcalc.Location = New System.Drawing.Point(173, 193)
+        Me.fallcalc.Margin = New System.Windows.Forms.Padding(4)
+        Me.fallcalc.Name = "fallcalc"
+        Me.fallcalc.Size = New System.Drawing.Size(99, 42)
+        Me.fallcalc.TabIndex = 42
+        Me.fallcalc.Text = "計算"
+        Me.fallcalc.UseVisualStyleBackColor = False
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label54.Location = New System.Drawing.Point(42, 64)
+        Me.Label54.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(233, 60)
+        Me.Label54.TabIndex = 39
+        Me.Label54.Text = "まず左表で計算する" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "下欄で高さを入れて計算へ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "左表に時間 ｔ " & _
+            "を入れて補正" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.BackColor = System.Drawing.Color.PeachPuff
+        Me.Label55.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label55.Location = New System.Drawing.Point(24, 22)
+        Me.Label55.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(204, 29)
+        Me.Label55.TabIndex = 37
+        Me.Label55.Text = "投げ上げ (k1=0)"
+        '
+        'Label56
+        '
+        Me.Label56.BackColor = System.Drawing.Color.Yellow
+        Me.Label56.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label56.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label56.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label56.Location = New System.Drawing.Point(441, 775)
+        Me.Label56.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(273, 38)
+        Me.Label56.TabIndex = 43
+        Me.Label56.Text = "小数点以下の表示桁数"
+        Me.Label56.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Digit
+        '
+        Me.Digit.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Digit.Font = New System.Drawing.Font("MS UI Gothic", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Digit.Location = New System.Drawing.Point(704, 777)
+        Me.Digit.Maximum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.Digit.Name = "Digit"
+        Me.Digit.Size = New System.Drawing.Size(78, 35)
+        Me.Digit.TabIndex = 44
+        Me.Digit.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Digit.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        '
+        'picvt
+        '
+        Me.picvt.BackColor = System.Drawing.Color.White
+        Me.picvt.Location = New System.Drawing.Point(966, 57)
+        Me.picvt.Margin = New System.Windows.Forms.Padding(4)
+        Me.picvt.Name = "picvt"
+        Me.picvt.Size = New System.Drawing.Size(48, 22)
+        Me.picvt.TabIndex = 24
+        Me.picvt.TabStop = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = My.Resources.Resources.空気抵抗力投げ上げ
+        Me.PictureBox1.Location = New System.Drawing.Point(966, 136)
+        Me.PictureBox1.Margin = New System.Windows.Forms.Padding(4)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(388, 292)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 12
+        Me.PictureBox1.TabStop = False
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.Yellow
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label2.Location = New System.Drawing.Point(149, 9)
+        Me.Label2.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(160, 51)
+        Me.Label2.TabIndex = 51
+        Me.Label2.Text = "投げ上げ"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Lname1
+        '
+        Me.Lname1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Lname1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.Lname1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Lname1.Location = New System.Drawing.Point(203, 11)
+        Me.Lname1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.Lname1.Name = "Lname1"
+        Me.Lname1.Size = New System.Drawing.Size(204, 36)
+        Me.Lname1.TabIndex = 11
+        Me.Lname1.Text = "ピンポン球-new"
+        Me.Lname1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Rname1
+        '
+        Me.Rname1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Rname1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.Rname1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Rname1.Location = New System.Drawing.Point(424, 11)
+        Me.Rname1.Margin = New System.Windows.Forms.Padding(9, 8, 0, 0)
+        Me.Rname1.Name = "Rname1"
+        Me.Rname1.Size = New System.Drawing.Size(204, 36)
+        Me.Rname1.TabIndex = 12
+        Me.Rname1.Text = "パチンコ球"
+        Me.Rname1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        '投げ上げ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(144.0!, 144.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.BackColor = System.Drawing.SystemColors.Control
+        Me.ClientSize = New System.Drawing.Size(1575, 866)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Digit)
+        Me.Controls.Add(Me.Label56)
+        Me.Controls.Add(Me.gH)
+        Me.Controls.Add(Me.gHlabel)
+        Me.Controls.Add(Me.table1)
+        Me.Controls.Add(Me.ytfig)
+        Me.Controls.Add(Me.vtfig)
+        Me.Controls.Add(Me.picvt)
+        Me.Controls.Add(Me.投げ下ろしへ)
+        Me.Controls.Add(Me.kyuutai)
+        Me.Controls.Add(Me.kyuutairei)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.end1)
+        Me.Controls.Add(Me.TableLayoutPanel2)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.Label1)
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "投げ上げ"
+        Me.Text = "球の投げ上げ"
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
+        Me.TableLayoutPanel2.ResumeLayout(False)
+        Me.TableLayoutPanel2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.table1.ResumeLayout(False)
+        Me.gH.ResumeLayout(False)
+        Me.gH.PerformLayout()
+        Me.TableLayoutPanel3.ResumeLayout(False)
+        Me.TableLayoutPanel3.PerformLayout()
+        CType(Me.Digit, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picvt, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class
