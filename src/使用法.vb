@@ -1,0 +1,3 @@
+Public Class 使用法
+
+End Class
