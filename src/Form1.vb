@@ -161,7 +161,7 @@ ERR:
         ' infinity rather than an error.
         If k2Radio.Checked Then
             vf = (m - k0) * g0 / k1
-            v = vf * (1 - Math.Exp(-k1 * t / m))
+            v = vf + (v0 - vf) * Math.Exp(-k1 * t / m)
             y = vf * t + m / k1 * (vf - v0) * (Math.Exp(-k1 * t / m) - 1)
         ElseIf k3Radio.Checked Then
             ' No drag: plain v0·t + g·t²/2. vf is not set in this branch.

@@ -30,6 +30,10 @@ Partial Public Class 投げ上げ
         t = CType(t1.Text, Double)
         v0 = CType(v01.Text, Double)
         throwup(r, m, v0, t)
+        If t > th Then
+            tt = t - th
+            freefall(tt)
+        End If
         ' s must be set before any ToString(s) call below.
         Display()
         y1.Text = y.ToString(s)
