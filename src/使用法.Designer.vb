@@ -19,7 +19,7 @@ Partial Class 使用法
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.setumei = New System.Windows.Forms.TextBox()
+        Me.setumei = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'setumei
@@ -27,11 +27,8 @@ Partial Class 使用法
         Me.setumei.BackColor = System.Drawing.Color.White
         Me.setumei.Dock = System.Windows.Forms.DockStyle.Fill
         Me.setumei.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.setumei.Multiline = True
         Me.setumei.Name = "setumei"
-        Me.setumei.ReadOnly = True
-        Me.setumei.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.setumei.TabStop = False
+        Me.setumei.Padding = New System.Windows.Forms.Padding(8)
         Me.setumei.Text = "・ 直径 d、質量 m、初速度 V0、落下時間 t を入れて「計算１」「計算２」を押すと、" & _
             "落下距離 y、落下速度 v、終端速度 vf が出ます。" & vbCrLf & _
             "・ 右の列は水滴（雨滴）です。直径を㎜で入れて「計算３」を押すと、質量は直径から求めて表示されます。" & vbCrLf & _
@@ -49,9 +46,7 @@ Partial Class 使用法
         '
         '使用法
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 18.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(640, 420)
+        Me.ClientSize = New System.Drawing.Size(720, 400)
         Me.Controls.Add(Me.setumei)
         Me.Name = "使用法"
         Me.Text = "使用法"
@@ -59,5 +54,5 @@ Partial Class 使用法
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents setumei As System.Windows.Forms.TextBox
+    Friend WithEvents setumei As System.Windows.Forms.Label
 End Class
