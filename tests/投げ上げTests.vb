@@ -49,6 +49,24 @@ Public Class 投げ上げTests
                     End Sub)
     End Sub
 
+    <Theory>
+    <InlineData("k0Radio", 2.8652, 2.4763, 0.7456, 3.1651, 1.6103, -6.4076)>
+    <InlineData("k11Radio", 2.8812, 2.5359, 0.755, 3.1997, 1.6314, -6.385)>
+    <InlineData("k2Radio", 3.791, 5.1653, 1.0349, 5.1721, 2.0706, -9.9826)>
+    Sub 抵抗係数を0にすると左の列はその式で投げ上げを計算する(radio As String, y As Double, v As Double, th As Double, h As Double, tL As Double, vL As Double)
+        OnOwnThread(Sub()
+                        Dim w = Shown(Of 投げ上げ)()
+                        CType(Find(w, "Digit"), NumericUpDown).Value = 4
+                        Check(w, radio)
+                        Click(w, "keisan1")
+                        Dim expected = {y, v, th, h, tL, vL}
+                        Dim results = Column(w, 1)
+                        For i = 0 To 5
+                            Assert.True(Math.Abs(CDbl(results(i)) - expected(i)) < 0.002, $"{String.Join(" ", results)} against {String.Join(" ", expected)}")
+                        Next
+                    End Sub)
+    End Sub
+
     <Fact>
     Sub 表示桁数は結果の小数点以下の桁を決める()
         OnOwnThread(Sub()
