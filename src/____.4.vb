@@ -579,12 +579,11 @@ Partial Public Class 投げ上げ
         ' The locals h, v, t and vf shadow the fields of the same names, so this handler leaves
         ' the graph state untouched.
         Dim h As Double
-        If htxt.Text = "" Then
+        If Not IsNumeric(htxt.Text) Then
             MsgBox("高さを入れる")
             Return
         End If
-        ' Text that is not a number makes this implicit conversion throw; only empty text is
-        ' checked above.
+        ' Empty or non-numeric text was sent back above, so this conversion does not throw.
         h = htxt.Text
         Dim c, v As Double
         ' c/k2 is the square of the speed at which k2*v*v equals c.

@@ -468,7 +468,7 @@ Err1:
         ' the values computed here.
         Dim v1, k, ex, t, vt As Double
 
-        If htxt.Text = "" Then
+        If Not IsNumeric(htxt.Text) Then
             MsgBox("高さを入れる")
             Exit Sub
         End If
@@ -477,8 +477,8 @@ Err1:
         ' 0, else NaN or infinity. Example: m = 1, k0 = 0, g0 = 9.8, k2 = 0.098 give v1 = 10.
         v1 = Math.Sqrt((m - k0) * g0 / k2) '終端速度(下向きプラス）
         k = 2 * v1 * k2 / m     'kの逆数=微小時間
-        ' CDbl throws on non-numeric text and nothing here catches it. A negative height makes ex
-        ' < 1 and t NaN; a height of zero gives t = 0.
+        ' Empty or non-numeric text was sent back above. A negative height makes ex < 1 and t NaN;
+        ' a height of zero gives t = 0.
         ex = Math.Exp(k2 * CDbl(htxt.Text) / m)    'e^k2y/mの計算値
         ' Inverts y = (m/k2)*ln cosh(k*t/2) for a start from rest, so v0 is not used; the log term
         ' is arcosh(ex). With the numbers above and a height of 10, ex = e^0.98 ≈ 2.66 and t ≈

@@ -127,12 +127,14 @@ Public Class 投げ上げTests
     End Sub
 
     <Fact>
-    Sub 高さhに届く初速度と上昇時間を出し空の高さには高さを求める()
+    Sub 高さhに届く初速度と上昇時間を出し空や数でない高さには高さを求める()
         OnOwnThread(Sub()
                         Dim w = Shown(Of 投げ上げ)()
                         Click(w, "keisan1")
                         Click(w, "gHlabel")
                         Assert.True(Find(w, "gH").Visible)
+                        Assert.Equal("高さを入れる", MessageAfterClick(w, "fallcalc"))
+                        Type(w, "htxt", "abc")
                         Assert.Equal("高さを入れる", MessageAfterClick(w, "fallcalc"))
                         Type(w, "htxt", "3")
                         Click(w, "fallcalc")

@@ -139,12 +139,14 @@ Public Class 投げ下ろしTests
     End Sub
 
     <Fact>
-    Sub 高さhからの落下時間と速度を出し空の高さには高さを求める()
+    Sub 高さhからの落下時間と速度を出し空や数でない高さには高さを求める()
         OnOwnThread(Sub()
                         Dim w = Shown(Of 投げ下ろし)()
                         Click(w, "keisan1")
                         Click(w, "gHlabel")
                         Assert.True(Find(w, "gH").Visible)
+                        Assert.Equal("高さを入れる", MessageAfterClick(w, "fallcalc"))
+                        Type(w, "htxt", "abc")
                         Assert.Equal("高さを入れる", MessageAfterClick(w, "fallcalc"))
                         Type(w, "htxt", "35")
                         Click(w, "fallcalc")
