@@ -239,6 +239,8 @@ ERR:
         s = "  （ この画面をクリックすると閉じる ）"
         gra.DrawString(s, f1, Brushes.Red, 0, y * 7.5)
         gra.DrawRectangle(Pens.Black, 0, 0, picQ.Width - 1, picQ.Height - 1)
+        gra.Dispose() : f1.Dispose()
+        If picQ.Image IsNot Nothing Then picQ.Image.Dispose()
         picQ.Image = pic : picQ.Visible = True
     End Sub
 
@@ -318,6 +320,7 @@ ERR:
         y = yt
         s = y.ToString("0.0")
         gra.DrawString(s, f1, Brushes.Blue, Sx + t * tex - 8, disparway)
+        p1.Dispose()
         p1 = New Pen(Color.Red)
         p1.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
         sp.X = Sx + t * tex : sp.Y = Sy - v * Vmaxy
@@ -334,9 +337,11 @@ ERR:
         ' The call overwrites y with the distance at Tend for the end label.
         fall(r, m, v0, Tend) : s = y.ToString("0.0")
         gra.DrawString(s, f1, Brushes.Blue, Sx + Tend * tex - 8, Sy * 1.06)
+        f1.Dispose()
         f1 = New Font("MS UI Gothic", 13)
         sp.X = Sx * 4.5 : sp.Y = Sy * 0.6
         gra.DrawString(ballname & "の速度変化", f1, Brushes.Red, sp)
+        f1.Dispose()
         f1 = New Font("MS UI Gothic", 10)
         ' Each step is 8 % of Sx in x and Tend/100 in time. About 112 steps therefore reach 9·Sx,
         ' slightly past Tend. When the loop ends, v and y hold the values for the last point.
@@ -349,6 +354,8 @@ ERR:
         Next
         gra.DrawLines(Pens.Red, pts)
         gra.Dispose() : p1.Dispose()
+        f1.Dispose()
+        If picvt.Image IsNot Nothing Then picvt.Image.Dispose()
         picvt.Image = pic
         Exit Sub
 ERR:

@@ -93,10 +93,12 @@ Partial Public Class 投げ上げ
         p1.X = w * 0.2
         p1.Y = h2 - vL * a1 - 5
         g.DrawString(fst, fnt, Brushes.Red, p1)
+        fnt.Dispose()
         fnt = New Font("MS UI Gothic", 13)
         p1.X = w * 4
         p1.Y = h1 * 0.1
         g.DrawString(ballname + "の速度変化", fnt, Brushes.Red, p1)
+        fnt.Dispose()
         fnt = New Font("MS UI Gothic", 10)
         p1.X = w
         p1.Y = h1 * 0.05
@@ -120,6 +122,7 @@ Partial Public Class 投げ上げ
         p2.Y = h1
         g.DrawLine(pen11, p1, p2)
         '赤点線plot
+        pen11.Dispose()
         pen11 = New Pen(Color.Red)
         pen11.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
         p1.X = w + t * a2
@@ -186,6 +189,8 @@ Partial Public Class 投げ上げ
         g.Dispose()
         pen11.Dispose()
         '描画されたBitmapオブジェクトをpictureBox1に表示する
+        fnt.Dispose()
+        If picvt.Image IsNot Nothing Then picvt.Image.Dispose()
         picvt.Image = canvas
     End Sub
     ''' <summary>
@@ -281,6 +286,7 @@ Partial Public Class 投げ上げ
         p2.Y = p1.Y
         g.DrawLine(pen11, p1, p2)
         '赤点線plot
+        pen11.Dispose()
         pen11 = New Pen(Color.Red)
         pen11.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
         p1.X = w + th * a2
@@ -304,6 +310,7 @@ Partial Public Class 投げ上げ
         p2.Y = p1.Y
         g.DrawLine(pen11, p1, p2)
         '点labereditor
+        fnt.Dispose()
         fnt = New Font("MS UI Gothic", 13)
         p1.X = w * 6
         p1.Y = h1 * 0.05
@@ -368,6 +375,7 @@ Partial Public Class 投げ上げ
         Next i
 
         ' This label must come after the search above, which is what sets tL.
+        fnt.Dispose()
         fnt = New Font("MS UI Gothic", 10)
         fst = tL.ToString("0.00")
         p1.X = w + tL * a2 - 25
@@ -383,6 +391,8 @@ Partial Public Class 投げ上げ
         g.Dispose()
         pen11.Dispose()
         '描画されたBitmapオブジェクトをpictureBox1に表示する
+        fnt.Dispose()
+        If picvt.Image IsNot Nothing Then picvt.Image.Dispose()
         picvt.Image = canvas
     End Sub
     ''' <summary>

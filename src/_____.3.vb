@@ -89,6 +89,7 @@ Partial Public Class 投げ下ろし
 
 
         '縦線描画
+        myPen.Dispose()
         myPen = New Pen(System.Drawing.Color.Red)
         myPen.DashStyle = Drawing2D.DashStyle.Dash
         p0.X = xs + t * xscale
@@ -119,10 +120,12 @@ Partial Public Class 投げ下ろし
         g.DrawLine(Pens.Black, xs, ys, xs, ys * 10)
         g.DrawLine(Pens.Black, xs, ys, xs * 10, ys)
 
+        f.Dispose()
         f = New Font("MS UI Gothic", 13)
         p0.X = xs * 4.5
         p0.Y = ys * 5
         g.DrawString(ballname + "の速度変化", f, Brushes.Red, p0)
+        f.Dispose()
         f = New Font("MS UI Gothic", 10)
         ' dx = 0.08*xs, so ix = CInt(112.5) = 112 (rounds to even), giving 113 samples out to x ≈
         ' 9.96*xs. Since i*dt*xscale equals i*dx, the x position and the sample time agree.
@@ -139,6 +142,8 @@ Partial Public Class 投げ下ろし
         g.DrawLines(Pens.Red, z)
         g.Dispose()
         myPen.Dispose()
+        f.Dispose()
+        If picvt.Image IsNot Nothing Then picvt.Image.Dispose()
         picvt.Image = bmp
 
         Exit Sub
@@ -175,11 +180,13 @@ Err1:
         Dim myPen As New Pen(System.Drawing.Color.Black)
         myPen.DashStyle = Drawing2D.DashStyle.Dash
 
+        f.Dispose()
         f = New Font("MS UI Gothic", 13)
         p1.X = xs * 2
         p1.Y = ys * 0.1
         g.DrawString(ballname & "の落下距離", f, Brushes.Red, p1)
         'ト 軸描画
+        f.Dispose()
         f = New Font("MS UI Gothic", 10)
         g.DrawLine(Pens.Black, xs, 0, xs, ys)
         g.DrawLine(Pens.Black, xs, ys, xs * 10, ys)
@@ -253,6 +260,7 @@ Err1:
         p1.X = xs * 0.2
         p1.Y = ys - y * dy - 5
         g.DrawString(s, f, Brushes.Red, p1)
+        myPen.Dispose()
         myPen = New Pen(System.Drawing.Color.Red)
         myPen.DashStyle = Drawing2D.DashStyle.Dash
         '縦線描画
@@ -271,6 +279,8 @@ Err1:
 
         g.Dispose()
         myPen.Dispose()
+        f.Dispose()
+        If picvt.Image IsNot Nothing Then picvt.Image.Dispose()
         picvt.Image = bmp
     End Sub
 
