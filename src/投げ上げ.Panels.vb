@@ -585,7 +585,7 @@ Partial Public Class 投げ上げ
         gH.Visible = False
     End Sub
 
-    Private Sub fallcalc_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fallcalc.Click
+    Private Sub fallcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fallcalc.Click
         ' The locals h, v, t and vf shadow the fields of the same names, so this handler leaves
         ' the graph state untouched.
         Dim h As Double

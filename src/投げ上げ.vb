@@ -1,7 +1,7 @@
 Partial Public Class 投げ上げ
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub 投げ上げ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Location = New Point(0, 0)
         Me.Width = Screen.GetBounds(Me).Width * 0.85
         Me.Height = Screen.GetBounds(Me).Height * 0.85

@@ -472,7 +472,7 @@ Err1:
         End If
     End Sub
 
-    Private Sub fallcalc_Click_1(sender As System.Object, e As System.EventArgs) Handles fallcalc.Click
+    Private Sub fallcalc_Click(sender As System.Object, e As System.EventArgs) Handles fallcalc.Click
 
         ' These locals hide the fields t and vt, so the graphs, which read the fields, never see
         ' the values computed here.
@@ -502,7 +502,7 @@ Err1:
         vtxt.Text = vt.ToString("0.0000")
     End Sub
 
-    Private Sub closeGH1_Click(sender As System.Object, e As System.EventArgs) Handles closegH.Click
+    Private Sub closegH_Click(sender As System.Object, e As System.EventArgs) Handles closegH.Click
         gH.Visible = False
     End Sub
 End Class

@@ -33,7 +33,7 @@ Partial Public Class 投げ下ろし
     Dim vt, yt As Double
     Dim ballname, s As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 投げ下ろし_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dispw, disph As Double
         Location = New Point(0, 0)
         dispw = Screen.GetBounds(Me).Width
