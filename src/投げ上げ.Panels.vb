@@ -12,7 +12,7 @@ Partial Public Class 投げ上げ
         ytfig.BackColor = Color.PeachPuff
         picvt.Visible = True
         table1.Visible = False
-        Dim w, h1, h2, v1 As Integer
+        Dim w, h1, h2 As Integer
         ' Assigning to Integer rounds the Double quotient. The axis is at w and the curves reach
         ' out to 9*w.
         w = picvt.Width / 10
@@ -23,7 +23,7 @@ Partial Public Class 投げ上げ
         th2 = v0 / g0
         Dim tf As Double
         tf = v0 * v0 / 2 / g0
-        Dim s1, s2, a1, a2, vscale, wscale As Double
+        Dim s1, a1, a2, vscale, wscale As Double
         ' vscale = th2/100, so the 201 samples (i = 0 to 200) span 0 to 2*th2, the vacuum flight
         ' time. Through wscale they spread over 8*w pixels.
         vscale = th2 / 100
@@ -209,7 +209,7 @@ Partial Public Class 投げ上げ
         th2 = v0 / g0
         Dim tf As Double
         tf = v0 * v0 / 2 / g0
-        Dim s1, s2, a1, a2, vscale, wscale As Double
+        Dim a1, a2 As Double
         ' a1 is pixels per metre, with the vacuum peak tf at 0.9*h1. a2 matches vtgraph, so both
         ' graphs share one time scale.
         a1 = h1 * 0.9 / tf
