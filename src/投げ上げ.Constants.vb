@@ -25,8 +25,6 @@ Partial Public Class 投げ上げ
                components.Dispose()
            End If
        Finally
-           ' Runs in Finally so the base form is still disposed if disposing the components
-           ' throws.
            MyBase.Dispose(disposing)
        End Try
     End Sub

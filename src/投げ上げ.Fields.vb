@@ -39,25 +39,11 @@ Partial Public Class 投げ上げ
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents closegH As System.Windows.Forms.Button
     Friend WithEvents Label56 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' NumericUpDown.Value is a Decimal and is always held between the control's Minimum and
-    ''' Maximum. Code that needs an Integer or a Double has to convert it.
-    ''' </summary>
     Friend WithEvents Digit As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' An empty TextBox returns an empty string from Text, not Nothing. Parsing that empty string
-    ''' as a number fails, so any numeric read must handle it.
-    ''' </summary>
     Friend WithEvents Rname1 As System.Windows.Forms.TextBox
     Friend WithEvents Lname1 As System.Windows.Forms.TextBox
 
-    ''' <summary>
-    ''' These fields are instance state shared by every handler on this form, so a value left from
-    ''' one calculation stays until it is overwritten. Each Double starts at 0.0. Because they are
-    ''' Double, dividing by zero gives Infinity or NaN rather than raising an error, so a bad input
-    ''' can pass through silently.
-    ''' </summary>
     Dim r As Double
     Dim m As Double
     Dim t As Double
@@ -80,8 +66,5 @@ Partial Public Class 投げ上げ
     Dim Q As Double
     Dim vt As Double
     Dim yt As Double
-    ''' <summary>
-    ''' These start as Nothing, not as an empty string, until something assigns them.
-    ''' </summary>
     Dim ballname, s As String
 End Class

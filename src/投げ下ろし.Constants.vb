@@ -19,7 +19,6 @@ Partial Public Class 投げ下ろし
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally ensures the base form is disposed even if disposing the components throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
